@@ -71,6 +71,18 @@ Public Class ViewerTests
         WhileModal(Main.Button2, Sub(dialog) answer(CType(dialog, Dialog1)))
     End Sub
 
+    ' Opens a picture, turns it in Image Options with the button given and returns the preview.
+    Private Shared Function TurnedPreview(ByVal rotate As Func(Of Dialog1, Button)) As Image
+        OpenPicture(MakePicture(40, 20))
+        Dim preview As Image = Nothing
+        InImageOptions(Sub(dialog)
+                           rotate(dialog).PerformClick()
+                           preview = dialog.PictureBox2.Image
+                           dialog.Cancel_Button.PerformClick()
+                       End Sub)
+        Return preview
+    End Function
+
     Private Shared Function IsRed(ByVal image As Image, ByVal x As Integer, ByVal y As Integer) As Boolean
         Return CType(image, Bitmap).GetPixel(x, y).ToArgb() = Color.Red.ToArgb()
     End Function
@@ -105,13 +117,7 @@ Public Class ViewerTests
 
     <Fact>
     Public Sub Rotate90TurnsAQuarterCounterClockwise()
-        OpenPicture(MakePicture(40, 20))
-        Dim preview As Image = Nothing
-        InImageOptions(Sub(dialog)
-                           dialog.Button1.PerformClick()
-                           preview = dialog.PictureBox2.Image
-                           dialog.Cancel_Button.PerformClick()
-                       End Sub)
+        Dim preview As Image = TurnedPreview(Function(dialog) dialog.Button1)
         Assert.Equal(New Size(20, 40), preview.Size)
         Assert.True(IsRed(preview, 0, 39))
         Assert.False(IsRed(preview, 0, 0))
@@ -119,13 +125,7 @@ Public Class ViewerTests
 
     <Fact>
     Public Sub Rotate180MovesTheCornerToTheOpposite()
-        OpenPicture(MakePicture(40, 20))
-        Dim preview As Image = Nothing
-        InImageOptions(Sub(dialog)
-                           dialog.Button2.PerformClick()
-                           preview = dialog.PictureBox2.Image
-                           dialog.Cancel_Button.PerformClick()
-                       End Sub)
+        Dim preview As Image = TurnedPreview(Function(dialog) dialog.Button2)
         Assert.Equal(New Size(40, 20), preview.Size)
         Assert.True(IsRed(preview, 39, 19))
         Assert.False(IsRed(preview, 0, 0))
