@@ -25,18 +25,22 @@ Public Class Dialog1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim bmRotate As Bitmap
+        Dim bmShown As Image = PictureBox2.Image
         ' Each click rotates the current preview again, so two presses turn it 180 degrees.
         bmRotate = New Bitmap(PictureBox2.Image)
         ' Rotate270 clockwise is a quarter turn counter-clockwise.
         bmRotate.RotateFlip(System.Drawing.RotateFlipType.Rotate270FlipNone)
         PictureBox2.Image = bmRotate
+        bmShown.Dispose()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim bmRotate As Bitmap
+        Dim bmShown As Image = PictureBox2.Image
         bmRotate = New Bitmap(PictureBox2.Image)
         bmRotate.RotateFlip(System.Drawing.RotateFlipType.Rotate180FlipNone)
         PictureBox2.Image = bmRotate
+        bmShown.Dispose()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

@@ -72,11 +72,14 @@ Public Class ViewerTests
     End Sub
 
     ' Opens a picture, turns it in Image Options with the button given and returns the preview.
+    ' The preview it replaces is disposed.
     Private Shared Function TurnedPreview(ByVal rotate As Func(Of Dialog1, Button)) As Image
         OpenPicture(MakePicture(40, 20))
         Dim preview As Image = Nothing
         InImageOptions(Sub(dialog)
+                           Dim replaced As Image = dialog.PictureBox2.Image
                            rotate(dialog).PerformClick()
+                           Assert.Throws(Of ArgumentException)(Function() replaced.Width)
                            preview = dialog.PictureBox2.Image
                            dialog.Cancel_Button.PerformClick()
                        End Sub)
