@@ -17,7 +17,7 @@ Public Class Dialog1
         Me.Close()
     End Sub
 
-    Private Sub PictureBox2_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Dialog1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Runs on every Load, so each opening restarts from the file last picked in Form1.
         PictureBox2.Load(Form1.OpenFileDialog1.FileName)
